@@ -75,7 +75,7 @@ Partial Public Class Form6954
         If status = 0 Then
             ' Only a prefix match is required, so any device string beginning with ELLALOR counts
             ' as the part.
-            Dim resStr As String = Regs6954.dev(Regs6954.addr590)
+            Dim resStr As String = Regs6954.EE590(Regs6954.addr590)
             If (Strings.Left(resStr, Len("ELLALOR"))) <> "ELLALOR" Then status = -3
         End If
 
@@ -459,7 +459,7 @@ Partial Public Class Form6954
         SuspendEvents = True
         Me.SuspendLayout()
         If readPart Then
-            Regs6954.readRegs(0, 7, False, True)
+            status = Regs6954.readRegs(0, 7, False, True)
             updateCommBox()
         End If
         updatePartBox(False)

@@ -12,6 +12,20 @@ Public Module settings
         End With
     End Sub
 
+    ''' <summary>
+    ''' Sets the settings that a settings file can change to the defaults in the resources.
+    ''' </summary>
+    Public Sub initVarSettings(ByRef settings As settings.settingsClass, ByRef dC As devConst)
+        With settings
+            .FinMHz = Val(My.Resources.FinMHz)
+            .F4SelLVDS = CByte(My.Resources.F4SelLVDS)
+            .OutputDsgnSel = CByte(My.Resources.OutputSel)
+            .OUTSEL(0) = CByte(My.Resources.OUT0SEL)
+            .OUTSEL(1) = CByte(My.Resources.OUT1SEL)
+            .OUTSEL(2) = CByte(My.Resources.OUT2SEL)
+        End With
+    End Sub
+
 
     Public Function saveRegVals(ByRef form As SaveFileDialog, ByRef Regs6954 As ELLALOR) As Boolean
         Dim file As System.IO.StreamWriter = Nothing
