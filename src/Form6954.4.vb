@@ -143,7 +143,7 @@ Partial Public Class Form6954
                 updateCommBox()
             End If
             .AutoRead = False
-            For output = 0 To dC.LASTOUTPUT
+            For output = 0 To devConst.LASTOUTPUT
                 SyncEnBoxes(output).Checked = (.SYNC_EN(output) = 1)
                 PD_DivBoxes(output).Checked = (.PD_DIV(output) = 1)
                 PD_OutBoxes(output).Checked = (.PD_OUT(output) = 1)
@@ -262,7 +262,7 @@ Partial Public Class Form6954
         Dim output As Short
         If inLimits(finVal, My.Resources.FinMin, My.Resources.FinMax) Then settings.FinMHz = finVal
         FinTextBox.Text = settings.FinMHz
-        For output = 0 To dC.LASTOUTPUT
+        For output = 0 To devConst.LASTOUTPUT
             updateFreqBox(output)
         Next
     End Sub
