@@ -70,22 +70,24 @@ Public Module Ui
         GetType(Control).GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    Private Function chipOn(ByVal board As Short) As ELLALOR
+        chipOn = New ELLALOR
+        chipOn.find590()
+        chipOn.addr590 = board
+    End Function
+
     ''' <summary>
     ''' Registers 0-7 of the chip on a board, read through a new ELLALOR.
     ''' </summary>
     Public Function chipRegs(Optional ByVal board As Short = 0) As Byte()
-        Dim chip As New ELLALOR
-        chip.find590()
-        chip.addr590 = board
+        Dim chip As ELLALOR = chipOn(board)
         Assert.That(chip.readRegs(0, 7, False, False), Iz.EqualTo(0))
         chip.AutoRead = False
         Return Enumerable.Range(0, 8).Select(Function(reg) chip.regs(CByte(reg))).ToArray
     End Function
 
     Public Sub setChipReg(ByVal reg As Byte, ByVal value As Byte, Optional ByVal board As Short = 0)
-        Dim chip As New ELLALOR
-        chip.find590()
-        chip.addr590 = board
+        Dim chip As ELLALOR = chipOn(board)
         chip.regs(reg) = value
         Assert.That(chip.writeRegs(reg, reg, False, False), Iz.EqualTo(0))
     End Sub
