@@ -31,10 +31,20 @@ Partial Public Class Form6954
         Me.ToolStripStatusText.Text = "Values Written..."
     End Sub
 
+    ''' <summary>
+    ''' The tab page whose Enter handler ran last. Mono raises a page's Enter again while focus
+    ''' stays inside it; the handlers act only when their page is newly entered.
+    ''' </summary>
+    Private enteredPage As TabPage
+
     Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterTabPage.Enter
+        If enteredPage Is RegisterTabPage Then Exit Sub
+        enteredPage = RegisterTabPage
         Me.updateAllRegBoxes(True)
     End Sub
     Private Sub SystemTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemTabPage.Enter
+        If enteredPage Is SystemTabPage Then Exit Sub
+        enteredPage = SystemTabPage
         Me.updateAllSysBoxes(True)
         'bring form to front if any other apps open. Otherwise print uses the wrong app for print
         If ActiveForm Is Nothing Then Me.Activate()

@@ -95,6 +95,17 @@
         Assert.That(item(form, "ToolStripStatusText").Text, Iz.EqualTo("Values Read..."))
     End Sub
 
+    <Test()> Public Sub WriteAllSendsTypedValues()
+        showTab(1)
+        ctl(form, "TBR3").Select()
+        ctl(form, "TBR3").Text = "5A"
+        ctl(form, "TBR5").Text = "x17"
+        ctl(form, "WrAllButton").Select()
+        click("WrAllButton")
+        Assert.That(chipRegs()(3), Iz.EqualTo(&H5A))
+        Assert.That(chipRegs()(5), Iz.EqualTo(&H17))
+    End Sub
+
     <Test()> Public Sub MEntryWritesAndShowsFrequency()
         ctl(form, "M1Box").Text = "5"
         raise(ctl(form, "M1Box"), "Leave")
