@@ -245,7 +245,6 @@ Partial Public Class Form6954
             End If
             DELBoxes(output).Text = .DEL(output)
         End With
-        updateFreqBox(output)
         updateCommBox()
     End Sub
 
