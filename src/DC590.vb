@@ -441,12 +441,15 @@ Public Class DC590
             deviceInfo.SN = StrDup(FT_MODEM_STATUS_DSR, vbNullChar)
             ftres = FT_ListDevicesDescription(deviceInfo.deviceNum, deviceInfo.SN, FT_LIST_BY_INDEX Or FT_OPEN_BY_SERIAL_NUMBER)
             If ftres = FT_OK Then
+                ' The structure is reused from board to board: a board that does not open leaves no
+                ' earlier board's handle behind, and is neither queried nor closed.
+                deviceInfo.ftHandle = 0
                 ftres = openSN(deviceInfo.SN, deviceInfo.ftHandle)
                 'Request ID string (?DC590), and read it.
                 sendString = "i" & Chr(13)
                 ' The literal 50 is passed where recBytes is ByRef, so the count read back is
                 ' discarded and only recString is used.
-                ftres = read590(deviceInfo.ftHandle, sendString, recString, 50, 1)
+                If ftres = FT_OK Then ftres = read590(deviceInfo.ftHandle, sendString, recString, 50, 1)
                 'Check recString contains "DC590" returns handle of device.
                 If ftres = FT_OK And recString <> "" Then
                     'Read 590 id parameters.

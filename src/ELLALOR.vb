@@ -245,7 +245,7 @@ Public Class ELLALOR
         'Prepare for and initiate a read of data from DC590 - and from the part
         listenStatus = DC590.read590(iHandle, sendString, recString, expectArraySize, 1)
         ' Listen for end of write -retrieve data in DLL buffer
-        listenStatus = DC590.close590(iHandle)
+        listenStatus = DC590.close590(iHandle) Or listenStatus
         'Error handling for reading from chip. This needs to be here before the data is unpacked!
         If (listenStatus <> 0) Or (expectArraySize <> sendLenCtr) Then
             If showDialog Then

@@ -350,7 +350,8 @@ Partial Public Class Form6954
         If isHex Then
             ' Only the last eight hex digits are kept, e.g. "123456789" becomes "23456789".
             If hexLen > 8 Then hexval = Strings.Right(hexval, 8)
-            toDec = Convert.ToInt32(hexval, 16)
+            ' As Val reads a decimal entry, an empty box gives 0 and "1G" gives 1.
+            toDec = CInt(Val("&H" & hexval))
         Else
             ' Val reads the leading number and ignores trailing text, so "12abc" gives 12;
             ' fractions round down, so 3.7 gives 3.

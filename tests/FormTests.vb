@@ -99,10 +99,12 @@
         showTab(1)
         ctl(form, "TBR3").Select()
         ctl(form, "TBR3").Text = "5A"
+        ctl(form, "TBR4").Text = ""
         ctl(form, "TBR5").Text = "x17"
         ctl(form, "WrAllButton").Select()
         click("WrAllButton")
         Assert.That(chipRegs()(3), Iz.EqualTo(&H5A))
+        Assert.That(chipRegs()(4), Iz.EqualTo(0), "an empty box is written as 0, as in decimal")
         Assert.That(chipRegs()(5), Iz.EqualTo(&H17))
     End Sub
 
