@@ -1,8 +1,6 @@
 Imports Microsoft.VisualBasic.PowerPacks
 
 Partial Public Class Form6954
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Runs each option handler again for parts 0 to 2 so every setting is rebuilt from the
     ''' controls, then sends registers 0 to 6 to the board in one write.

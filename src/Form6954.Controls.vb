@@ -1,6 +1,4 @@
 Partial Public Class Form6954
-    Inherits System.Windows.Forms.Form
-
 #Region "Status strip"
     ''' <summary>
     ''' Shows whether communication is on, and a failed last transfer (status below 0).

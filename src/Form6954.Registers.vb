@@ -1,6 +1,4 @@
 Partial Public Class Form6954
-    Inherits System.Windows.Forms.Form
-
     Public dC As New devConst 'Information about part and demo circuit
     Public Regs6954 As New ELLALOR 'Image of DC590 and part
 
