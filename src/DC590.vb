@@ -306,7 +306,7 @@ Public Class DC590
         Try
             ' The return code is ignored. Only whether the call throws, as when ftd2xx.dll cannot
             ' be loaded, decides the result.
-            Dim ftres As Integer = FT_ListDevicesNum(0, VariantType.Null, FT_LIST_NUMBER_ONLY)
+            FT_ListDevicesNum(0, VariantType.Null, FT_LIST_NUMBER_ONLY)
         Catch ex As Exception
             dllExists = False
         End Try
@@ -319,9 +319,8 @@ Public Class DC590
     Private Function reset590(ByVal ftHandlei As Integer) As Integer
         Dim ftres As Integer
         ftres = FT_ResetDevice(ftHandlei)
-        ' FT_BAUD_300 is used here only for its value: the thread pauses 300 ms after the reset,
-        ' so changing that constant also changes this delay.
-        System.Threading.Thread.Sleep(FT_BAUD_300)
+        ' The thread pauses 300 ms after the reset.
+        System.Threading.Thread.Sleep(300)
         reset590 = ftres
     End Function
 
@@ -422,14 +421,13 @@ Public Class DC590
         Dim sendString As String
         ' Split replaces this array with a new one, so the declared size only matters if no split
         ' runs.
-        Dim IDNparams(FT_OTHER_ERROR - 1) As String
+        Dim IDNparams(16) As String
         deviceInfo.SN = ""
         deviceInfo.EE = ""
         deviceInfo.found590 = False
-        ' FT_MODEM_STATUS_DSR is &H20, so this presizes a 32-character buffer of null characters.
-        ' The driver writes into the passed buffer, so the buffer must exist and be long enough
-        ' before the call.
-        recString = StrDup(FT_MODEM_STATUS_DSR, vbNullChar)
+        ' This presizes a 32-character buffer of null characters. The driver writes into the
+        ' passed buffer, so the buffer must exist and be long enough before the call.
+        recString = StrDup(32, vbNullChar)
         ' FT_LIST_BY_INDEX combined with FT_OPEN_BY_DESCRIPTION asks for the description string of
         ' the device at deviceNum, which is the driver's list index.
         ftres = FT_ListDevicesDescription(deviceInfo.deviceNum, recString, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION)
@@ -438,7 +436,7 @@ Public Class DC590
         If StrComp(recString, "USB <-> Serial", CompareMethod.Text) = 0 Or StrComp(recString, "USB SERIAL CONTROLLER", CompareMethod.Text) = 0 Then
             ' This is the same 32-character presized buffer, here filled with the serial number of
             ' the device at this index.
-            deviceInfo.SN = StrDup(FT_MODEM_STATUS_DSR, vbNullChar)
+            deviceInfo.SN = StrDup(32, vbNullChar)
             ftres = FT_ListDevicesDescription(deviceInfo.deviceNum, deviceInfo.SN, FT_LIST_BY_INDEX Or FT_OPEN_BY_SERIAL_NUMBER)
             If ftres = FT_OK Then
                 ' The structure is reused from board to board: a board that does not open leaves no
@@ -507,8 +505,8 @@ Public Class DC590
     Public Function find590() As Boolean
         Dim ftres As Integer, boardIndex As Integer
         Dim numFound As Short
-        Dim idial As infoFTDI
-        idial = New infoFTDI
+        Dim boardInfo As infoFTDI
+        boardInfo = New infoFTDI
         find590 = False
         p590Devices = 0
         'Set up device data structure
@@ -525,13 +523,13 @@ Public Class DC590
                 numFound = MAXFTDIDEVICES
             End If
             For boardIndex = 0 To numFound - 1
-                idial.deviceNum = boardIndex
-                get590info(idial)
-                If idial.found590 = True Then
+                boardInfo.deviceNum = boardIndex
+                get590info(boardInfo)
+                If boardInfo.found590 = True Then
                     ' p590Info holds only the boards that answered as DC590, packed from index 0,
                     ' so its indices differ from the driver's list indices.
-                    p590Info(p590Devices) = idial
-                    p590Devices = CType(p590Devices + 1S, Short)
+                    p590Info(p590Devices) = boardInfo
+                    p590Devices = p590Devices + 1S
                 End If
             Next boardIndex
             If p590Devices > 0 Then
@@ -561,7 +559,7 @@ Public Class DC590
 
         ' Open DC590 communications
 
-        Dim ftHandle As Integer, ftres As Integer, bytesWritten As Integer, tempftHandle As Integer
+        Dim ftHandle As Integer, ftres As Integer, bytesWritten As Integer
 
         ' With communication disabled, nothing is opened and 0 is returned.
         If pEnComm = False Then Exit Function
@@ -606,10 +604,7 @@ Public Class DC590
         ' checked.
         ftres = FT_Write(ftHandle, "MSX" & Chr(13), 4, bytesWritten)
 
-        ' success!
-        If bytesWritten = 4 Then
-            tempftHandle = ftHandle
-        Else
+        If bytesWritten <> 4 Then
             ' error
             ftres = FT_Close(ftHandle)
             If showDialog = True Then
@@ -618,8 +613,8 @@ Public Class DC590
             Return -1
         End If
 
-        ' The caller owns this handle and must release it with close590.
-        Return tempftHandle
+        ' success! The caller owns this handle and must release it with close590.
+        Return ftHandle
 
     End Function
 
