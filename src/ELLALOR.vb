@@ -46,7 +46,7 @@ Public Class ELLALOR
     End Property
 
     '----Autos----'
-    Private pRegs(33) As Byte
+    Private pRegs(devConst.LASTREG) As Byte
     Private pAutoWrite As Boolean = False
     Private pAutoRead As Boolean = False
 
@@ -82,13 +82,13 @@ Public Class ELLALOR
         wrapAround = False
         ' Only registers 0 to 7 and the hidden registers 32 to 33 are accepted, and an end
         ' register above 33 is rejected.
-        If startReg < 0 Or startReg > 33 Then
+        If startReg < 0 Or startReg > devConst.LASTREG Then
             Exit Function
         End If
-        If (startReg > 7 And startReg < HIDDENREG) Then
+        If (startReg > devConst.ROLLREG And startReg < HIDDENREG) Then
             Exit Function
         End If
-        If (startReg <= 33 And endReg > 33) Or (startReg >= HIDDENREG And endReg < HIDDENREG) Then
+        If (startReg <= devConst.LASTREG And endReg > devConst.LASTREG) Or (startReg >= HIDDENREG And endReg < HIDDENREG) Then
             Exit Function
         End If
         If startReg >= HIDDENREG And endReg < startReg Then
@@ -103,21 +103,21 @@ Public Class ELLALOR
             ' An end below the start wraps through register 7 back to 0. For example, start 6 and
             ' end 1 covers 6, 7, 0 and 1.
             wrapAround = True
-            sendLenCtr = 7 - CByte(startReg) + 1 + endReg + 1
+            sendLenCtr = devConst.ROLLREG - startReg + 1 + endReg + 1
         Else
             sendLenCtr = endReg - startReg + 1
         End If
         If Not singleShot Then 'If a burst write, determine start address
             ' The address byte is twice the register number with bit 0 clear for a write, so
             ' register 3 is sent as "06".
-            sendString = "xS" & formatHex(CInt(startReg * 2))
+            sendString = "xS" & formatHex(startReg * 2)
         Else
             sendString = ""
         End If
         'The writing routine is different depending on not crossing over the
         'maximum address end point.
         If wrapAround Then
-            setEndReg = 7
+            setEndReg = devConst.ROLLREG
         Else
             setEndReg = endReg
         End If
@@ -161,7 +161,7 @@ Public Class ELLALOR
         If singleShot Then 'Sending individual bytes to non-sequential addresses
             ' Each single-shot register gets its own frame, "xS" + address + "S" + data + "X", so
             ' non-sequential addresses need no auto-increment.
-            sendString = sendString & "xS" & formatHex(regAddr * 2S) & "S" & formatHex(CInt(pRegs(regAddr))) & "X" 'Always keep the same address for single shot writing
+            sendString = sendString & "xS" & formatHex(regAddr * 2S) & "S" & formatHex(pRegs(regAddr)) & "X" 'Always keep the same address for single shot writing
             ' The return value is the number of characters added: 8 for a framed byte, 3 for one
             ' burst byte.
             buildWrString = buildWrString + 8
@@ -187,13 +187,13 @@ Public Class ELLALOR
         Dim expectArraySize As Integer
         Dim numRecChars As Integer
         sendString = ""
-        If startReg < 0 Or startReg > 33 Then
+        If startReg < 0 Or startReg > devConst.LASTREG Then
             Exit Function
         End If
-        If (startReg > 7 And startReg < HIDDENREG) Then
+        If (startReg > devConst.ROLLREG And startReg < HIDDENREG) Then
             Exit Function
         End If
-        If (startReg <= 33 And endReg > 33) Or (startReg >= HIDDENREG And endReg < HIDDENREG) Then
+        If (startReg <= devConst.LASTREG And endReg > devConst.LASTREG) Or (startReg >= HIDDENREG And endReg < HIDDENREG) Then
             Exit Function
         End If
         If startReg >= HIDDENREG And endReg < startReg Then
@@ -205,13 +205,13 @@ Public Class ELLALOR
         ElseIf endReg < startReg Then
             wrapAround = True
             ' Counts the bytes in a wrapped read. For start 6 and end 1 this is 7-6+1 + 1+1 = 4.
-            sendLenCtr = 7 - startReg + 1 + endReg + 1
+            sendLenCtr = devConst.ROLLREG - startReg + 1 + endReg + 1
         Else
             sendLenCtr = endReg - startReg + 1
         End If
 
         If wrapAround Then
-            setEndReg = 7
+            setEndReg = devConst.ROLLREG
         Else
             setEndReg = endReg
         End If
@@ -251,7 +251,6 @@ Public Class ELLALOR
             If showDialog Then
                 MsgBox(" COM Error reading from part." & StrDup(2, vbCrLf) & "Is the ribbon cable connected?")
             End If
-            readRegs = 1 'Just to indicate that error occured.
             readRegs = -3 'This status happens if there was a COMM error to the part
             Exit Function
         End If
@@ -274,7 +273,7 @@ Public Class ELLALOR
     Private Function buildRdString(ByRef sendString As String, ByVal regAddr As Byte, ByVal numBytes As Integer) As Integer
         buildRdString = 0
         ' Bit 0 set marks a read, so register 5 is sent as "0B".
-        sendString = sendString & "xS" & formatHex(CInt(regAddr * 2S Or 1S))
+        sendString = sendString & "xS" & formatHex(regAddr * 2S Or 1S)
         buildRdString = buildRdString + 4
         sendString = sendString & StrDup(numBytes, "R")
         buildRdString = buildRdString + numBytes
@@ -424,7 +423,7 @@ End Set
 End Property
 Public Property CMSINV(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         ' Outputs 0, 1 and 2 use registers 1, 3 and 5. Outputs above 2 read as 0, and writes to
         ' them are ignored.
         pAddr = CByte(&H1 + (2S * output))
@@ -435,7 +434,7 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H1 + (2S * output))
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, 6, 6)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -444,7 +443,7 @@ End Set
 End Property
 Public Property DEL(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H1 + (2S * output))
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
         DEL = getBits(pRegs(pAddr), 5, 0)
@@ -453,7 +452,7 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H1 + (2S * output))
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, 5, 0)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -462,7 +461,7 @@ End Set
 End Property
 Public Property LVCS(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         ' Outputs 0, 1 and 2 use registers 2, 4 and 6.
         pAddr = CByte(&H2 + (2S * output))
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
@@ -472,7 +471,7 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H2 + (2S * output))
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, 6, 6)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -481,7 +480,7 @@ End Set
 End Property
 Public Property M(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H2 + (2S * output))
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
         M = getBits(pRegs(pAddr), 5, 0)
@@ -490,7 +489,7 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H2 + (2S * output))
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, 5, 0)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -501,8 +500,7 @@ Public Property PART() As Byte
 Get
     pAddr = &H7
     If AutoRead Then pStat = readRegs(pAddr, pAddr)
-    pStat = getBits(pRegs(pAddr), 4, 0)
-    PART = CByte(pStat)
+    PART = getBits(pRegs(pAddr), 4, 0)
 End Get
 Set(ByVal Value As Byte)
     pAddr = &H7
@@ -527,8 +525,8 @@ End Set
 End Property
 Public Property PD_DIV(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
-        pAddr = CByte(&H0)
+    If (output <= devConst.LASTOUTPUT) Then
+        pAddr = &H0
         ' Outputs 0, 1 and 2 use bits 0, 2 and 4 of register 0.
         pBit = CByte(2S * output)
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
@@ -538,8 +536,8 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
-        pAddr = CByte(&H0)
+    If (output <= devConst.LASTOUTPUT) Then
+        pAddr = &H0
         pBit = CByte(2S * output)
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, pBit, pBit)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -548,8 +546,8 @@ End Set
 End Property
 Public Property PD_OUT(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
-        pAddr = CByte(&H0)
+    If (output <= devConst.LASTOUTPUT) Then
+        pAddr = &H0
         ' Outputs 0, 1 and 2 use bits 1, 3 and 5 of register 0.
         pBit = CByte(2S * output + 1S)
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
@@ -559,8 +557,8 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
-        pAddr = CByte(&H0)
+    If (output <= devConst.LASTOUTPUT) Then
+        pAddr = &H0
         pBit = CByte(2S * output + 1S)
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, pBit, pBit)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)
@@ -575,7 +573,7 @@ End Get
 End Property
 Public Property SYNC_EN(ByVal output As Byte) As Byte
 Get
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H1 + (2S * output))
         If AutoRead Then pStat = readRegs(pAddr, pAddr)
         SYNC_EN = getBits(pRegs(pAddr), 7, 7)
@@ -584,7 +582,7 @@ Get
     End If
 End Get
 Set(ByVal Value As Byte)
-    If (output <= 2S) Then
+    If (output <= devConst.LASTOUTPUT) Then
         pAddr = CByte(&H1 + (2S * output))
         pRegs(pAddr) = putBits(pRegs(pAddr), Value, 7, 7)
         If AutoWrite Then pStat = writeRegs(pAddr, pAddr)

@@ -42,7 +42,7 @@ Public Module settings
 
                 vString2 = "# All values in Hexadecimal" + vbCrLf
                 ' The header ends with 0x07:, the last of the eight addresses written below.
-                vString2 = vString2 + vString + "# Register values from 0x00 to " + String.Format("0x{0:x2}:", CByte(7)) + vbCrLf + "#"
+                vString2 = vString2 + vString + "# Register values from 0x00 to " + String.Format("0x{0:x2}:", devConst.ROLLREG) + vbCrLf + "#"
                 file.WriteLine(vString2)
 
                 With Regs6954
