@@ -2,20 +2,20 @@ Imports Microsoft.VisualBasic.PowerPacks
 
 Partial Public Class Form6954
     ''' <summary>
-    ''' Runs each option handler again for parts 0 to 2 so every setting is rebuilt from the
+    ''' Runs each option handler again for outputs 0 to 2 so every setting is rebuilt from the
     ''' controls, then sends registers 0 to 6 to the board in one write.
     ''' </summary>
     Private Sub WrAllSysButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WrAllSysButton.Click
-        Dim currentPart As Short
+        Dim output As Short
         Me.SuspendLayout()
-        For currentPart = 0 To 2
-            Me.SYNC_ENxBox_CheckedChanged(Nothing, Nothing, False, currentPart)
-            Me.PD_DIVxBox_CheckedChanged(Nothing, Nothing, False, currentPart)
-            Me.PD_OUTxBox_CheckedChanged(Nothing, Nothing, False, currentPart)
-            Me.updateMBox(True, False, currentPart, 0)
-            Me.updateDELBox(True, False, currentPart, 0)
-            Me.CMSINVxBox_CheckedChanged(Nothing, Nothing, False, currentPart)
-            Me.LVCSxBox_SelectedIndexChanged(Nothing, Nothing, False, currentPart)
+        For output = 0 To devConst.LASTOUTPUT
+            Me.SYNC_ENxBox_CheckedChanged(Nothing, Nothing, False, output)
+            Me.PD_DIVxBox_CheckedChanged(Nothing, Nothing, False, output)
+            Me.PD_OUTxBox_CheckedChanged(Nothing, Nothing, False, output)
+            Me.updateMBox(True, False, output, 0)
+            Me.updateDELBox(True, False, output, 0)
+            Me.CMSINVxBox_CheckedChanged(Nothing, Nothing, False, output)
+            Me.LVCSxBox_SelectedIndexChanged(Nothing, Nothing, False, output)
         Next
         Me.PDALLBox_CheckedChanged(Nothing, Nothing, False)
         With Regs6954
@@ -35,7 +35,7 @@ Partial Public Class Form6954
     ''' </summary>
     Private enteredPage As TabPage
 
-    Private Sub RegisterTabPag_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterTabPage.Enter
+    Private Sub RegisterTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterTabPage.Enter
         If enteredPage Is RegisterTabPage Then Exit Sub
         enteredPage = RegisterTabPage
         Me.updateAllRegBoxes(True)
@@ -178,9 +178,7 @@ Partial Public Class Form6954
     Private Sub ExportRegsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportRegsMenuItem.Click
         ' Nothing is exported unless the dialog returns OK.
         If SaveFileDialog3.ShowDialog = Windows.Forms.DialogResult.OK Then
-            With settings
-                Global.ELLALOR.settings.saveRegVals(SaveFileDialog3, Regs6954)
-            End With
+            Global.ELLALOR.settings.saveRegVals(SaveFileDialog3, Regs6954)
         End If
     End Sub
 

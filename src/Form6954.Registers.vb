@@ -426,10 +426,8 @@ Partial Public Class Form6954
         Dim index As Integer
         Dim onColor As Color
         Dim offColor As Color
-        Dim commColor As Color
         onColor = Color.Ivory
         offColor = Color.BurlyWood
-        commColor = Color.Black
         Dim bitmask As Byte
         Dim iBit As Byte
         Dim bitval As Byte

@@ -3,10 +3,6 @@ Imports System.Runtime.Serialization
 Imports System.Runtime.Serialization.Formatters.Binary
 
 Public Module settings
-    Private Dim tmp As Double
-    Private Dim tmpDec As Decimal
-    Private Dim tmpI As Integer
-
     Public Sub initConstSettings(ByRef settings As settings.settingsClass)
         With settings
         End With
@@ -91,14 +87,12 @@ Public Module settings
 
         Dim binFrmt As BinaryFormatter = New BinaryFormatter
         Dim rdFile As FileStream = Nothing
-        Dim settingsTmp As New settingsClass
         Dim I As Short
 
         ' Only settingsClass may be deserialized. Any other type in the file throws, and the catch
         ' below reports that as an open failure.
         binFrmt.Binder = New settingsBinder()
 
-        settingsTmp = settings
         If form.FileName <> "" Then
             Try
                 rdFile = form.OpenFile
